@@ -66,4 +66,35 @@ Public Class frmLegoStore                                                       
         ' and it raises PrintPage to draw each page.
         PrintDocument1.Print()
     End Sub
+
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage                                '<draws the receipt on the page: the store's name, each set with its quantity and price, then the totals as the form shows them
+        'Declare variables
+        Dim SetNames() As Label = {lblDelorean, lblMiniCooper, lblRestaurant, lblUnitedNations, lblWorkshop}                                        '<labels that hold the name of each set
+        Dim Quantities() As TextBox = {txtDeloren, txtMiniCooper, txtRestaurant, txtUnitedNations, txtWorkshop}                                     '<text boxes that hold the quantity of each set, in the same order
+        Dim Prices() As Label = {lblDeloreanPrice, lblMiniCooperPrice, lblRestaurantPrice, lblUnitedNationsPrice, lblWorkshopPrice}                 '<labels that hold the price of each set, in the same order
+        Dim TotalNames() As Label = {lblSubtotal, lblSalesTax, lblTotalCost}                                                                        '<labels that name each total
+        Dim Totals() As Label = {lblDisplaySubtotal, lblDisplaySalesTax, lblDisplayTotalCost}                                                       '<labels that show each total, in the same order
+        Dim X As Single = e.MarginBounds.Left                                                                                                       '<left edge of the receipt
+        Dim Y As Single = e.MarginBounds.Top                                                                                                        '<top of the next line to be drawn
+        Dim LineHeight As Single = Me.Font.GetHeight(e.Graphics) * 1.5F                                                                             '<distance between two lines of the receipt
+
+        'Draw the receipt
+        e.Graphics.DrawString(lblHeader.Text, lblHeader.Font, Brushes.Black, X, Y)                                                                  '<the store's name, in the header's font
+        Y += lblHeader.Font.GetHeight(e.Graphics) * 2
+        e.Graphics.DrawString(lblDeloreanQty.Text, Me.Font, Brushes.Black, X + 250, Y)                                                              '<heading of the quantity column
+        Y += LineHeight
+        For i As Integer = 0 To SetNames.Length - 1                                                                                                 '<one line for each set: its name, quantity and price
+            e.Graphics.DrawString(SetNames(i).Text, Me.Font, Brushes.Black, X, Y)
+            e.Graphics.DrawString(Quantities(i).Text, Me.Font, Brushes.Black, X + 250, Y)
+            e.Graphics.DrawString(Prices(i).Text, Me.Font, Brushes.Black, X + 400, Y)
+            Y += LineHeight
+        Next
+        Y += LineHeight
+        For i As Integer = 0 To TotalNames.Length - 1                                                                                               '<one line for each total: its name and the figure the form shows
+            e.Graphics.DrawString(TotalNames(i).Text, Me.Font, Brushes.Black, X, Y)
+            e.Graphics.DrawString(Totals(i).Text, Me.Font, Brushes.Black, X + 400, Y)
+            Y += LineHeight
+        Next
+        e.HasMorePages = False                                                                                                                      '<the receipt fits on one page
+    End Sub
 End Class 'class ends
